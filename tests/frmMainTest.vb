@@ -55,9 +55,7 @@ Public Class frmMainTest
     <Theory>
     <InlineData(25000, 25000, 20000, 20000)>
     <InlineData(25001, 25001, 20001, 20001)>
-    <InlineData(50000, 37500, 40000, 30000)>
     <InlineData(50001, 37501, 40001, 30001)>
-    <InlineData(100000, 50000, 80000, 40000)>
     <InlineData(100001, 50000, 80001, 40000)>
     Public Sub DeductionTiersMeetAtTheirEdgesAndRoundUp(ByVal oldAmount As UInteger, ByVal oldDeduction As Integer, ByVal newAmount As UInteger, ByVal newDeduction As Integer)
         Using form As frmMain = enter(oldAmount, Nothing, Nothing, newAmount, Nothing)

@@ -51,7 +51,7 @@ Public Class C1FlexGrid
                 column.CellTemplate = New NumberCell()
             Next
             RowHeadersVisible = CInt(head(1)) > 0
-            For Each column As Match In Regex.Matches(value, "(\d+)\{((?:[^""}]|""[^""]*(?:""""[^""]*)*"")*)\}")
+            For Each column As Match In Regex.Matches(value, "(\d+)\{([^}]*)\}")
                 applyColumnInfo(Columns(CInt(column.Groups(1).Value)), column.Groups(2).Value)
             Next
         End Set
