@@ -3,7 +3,7 @@ Imports C1.Win.C1FlexGrid
 Public Class frmMain
 
     Private Sub btnCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        calcInsuranceDuduction()
+        calcInsuranceDeduction()
     End Sub
 
     Private Sub grid_AfterEdit(ByVal sender As Object, ByVal e As C1.Win.C1FlexGrid.RowColEventArgs) Handles fgrdOldLifeInsurance.AfterEdit, fgrdNewLifeInsurance.AfterEdit, fgrdNewPersonalPension.AfterEdit, fgrdOldPersonalPension.AfterEdit, fgrdNewNursingInsurance.AfterEdit
@@ -70,7 +70,7 @@ Public Class frmMain
     ''' <summary>
     ''' 保険料控除額を計算
     ''' </summary>
-    Private Sub calcInsuranceDuduction()
+    Private Sub calcInsuranceDeduction()
         ' 保険料控除額Total
         Dim deductionTotal As Integer
 
@@ -330,7 +330,7 @@ Public Class frmMain
         End With
     End Sub
 
-    Private Sub frmInput_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMain_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Fills every result box with "0" and empties the grids, so the form starts in the same
         ' state as after a clear.
         initForm()
@@ -353,7 +353,7 @@ Public Class frmMain
 
     Private Sub btnCalcDeduction_Click(sender As System.Object, e As System.EventArgs) Handles btnCalcDeduction.Click
         ' 保険料控除額を計算する
-        calcInsuranceDuduction()
+        calcInsuranceDeduction()
 
     End Sub
 
